@@ -141,15 +141,13 @@ Public Class Form1
 
             While Loadsrw.Peek() > -1
                 LoadLine = Loadsrw.ReadLine
-                ' Lines starting with "[" are section headers and [EOF] markers and are skipped.
-                ' Keys are matched by name alone, whatever section they sit in.
-                If Mid(LoadLine, 1, 1) = "[" Then
+                ' Lines starting with "[" are section headers and [EOF] markers and are skipped, and
+                ' so are lines without "=", blank lines included. Keys are matched by name alone,
+                ' whatever section they sit in.
+                If Mid(LoadLine, 1, 1) = "[" OrElse InStr(LoadLine, othSplit) = 0 Then
                 Else
                     DataLine = LoadLine.Split(othSplit) '[=]でデータを分割する。インデックス付き変数DataLine()にデータを配列として格納
                     Dim ii As Integer = 2
-                    ' Every non-section line must contain "=". A line without one, blank lines
-                    ' included, has no DataLine(1). The Case Else below then throws, and every key
-                    ' after it stays at its default.
                     Do Until DataLine.Length <= ii
                         DataLine(1) = DataLine(1) & othSplit & DataLine(ii)
                         ii = ii + 1
@@ -159,10 +157,10 @@ Public Class Form1
                             Me.Text = DataLine(1)
                         Case "Form1_Left"
                             ' The value is converted implicitly to Integer. A non-numeric value
-                            ' throws and ends the read.
-                            Me.Left = DataLine(1)
+                            ' is skipped, and the start position stays.
+                            If IsNumeric(DataLine(1)) Then Me.Left = DataLine(1)
                         Case "Form1_Top"
-                            Me.Top = DataLine(1)
+                            If IsNumeric(DataLine(1)) Then Me.Top = DataLine(1)
                         Case "Form2_Left"
                             TextBox1.Text = DataLine(1)
                         Case "Form2_Top"
@@ -269,10 +267,12 @@ Public Class Form1
 
         Catch ex As Exception
             ' Error 53 is "file not found", so a missing ini is created from the current control
-            ' values. Any other error ends the load with no message.
+            ' values, with the designer title as its Version. Any other error ends the load with
+            ' no message.
             If Err.Number = 53 Then
                 MsgBox(" X1217_1010p.ini の設定ファイルが確認できません。 " & vbCrLf &
                        "　X1217_1010p.ini ファイルを新規で作成します。　")
+                Me.Text = LatestVer
                 SAVE_ini_Form1()
             End If
         Finally

@@ -76,7 +76,7 @@ Public Class Form1Tests
     Public Sub MissingIniIsReportedAndWritten()
         Start()
         Assert.Single(Messages)
-        Assert.True(File.Exists(Ini))
+        Assert.Contains("Version=" & Title, File.ReadAllLines(Ini))
     End Sub
 
     <Fact>
@@ -149,11 +149,10 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub BrokenLinesStopTheReadOrTheStart()
-        ' A line without "=" ends the read quietly: the keys after it keep their defaults.
-        Dim form = Start("Version=" & Title, "Form2_FreePic_CALL2=JA1ABC", "no equals sign", "Form2_FreePic_CALL3=JA1XYZ")
-        Assert.Equal("JA1ABC", form.Ftext_CALL2.Text)
-        Assert.Equal("CALL_3", form.Ftext_CALL3.Text)
+    Public Sub BrokenLinesAreSkippedOrStopTheStart()
+        ' Lines without "=" and non-numeric positions are skipped: the keys after them still load.
+        Dim form = Start("Version=" & Title, "no equals sign", "", "Form1_Left=abc", "Form1_Top=abc", "Form2_FreePic_CALL3=JA1XYZ")
+        Assert.Equal("JA1XYZ", form.Ftext_CALL3.Text)
         Assert.Empty(Messages)
         Launcher.Dispose()
         ' A non-numeric timer shows the start-up error once the OFF_AIR texts are set.
