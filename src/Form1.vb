@@ -233,8 +233,6 @@ Public Class Form1
                             Ftext_URL14.Text = DataLine(1)
                         Case "Form2_FreePic_URL15"
                             Ftext_URL15.Text = DataLine(1)
-                        Case Else
-                            DataLine(1) = DataLine(1)
                     End Select
                 End If
             End While
@@ -247,12 +245,6 @@ Public Class Form1
             ' no Version line. Either one differs from the designer title kept in LatestVer, so an
             ' old or versionless file is converted once and then saved with the current title.
             If Me.Text <> LatestVer Then '（version up)
-                Select Case Me.Text
-                    Case Me.Text
-                        defVersion = "X1217_1010p_Ver20xxxxxx.ini"
-                    Case Else
-                        defVersion = "X1217_1010p_Ver20xxxxxx.ini"
-                End Select
                 MsgBox(" X1217_1010.ini ファイル を 新しいファイルにに変換して" & vbCrLf &
                        "古いファイルは " & defVersion & " に変更します。")
                 Me.Text = LatestVer
